@@ -101,27 +101,20 @@ Public Class frmTicTacToe
     End Sub
 
     Private Sub DoComputerMove()
-        'Try to win
-        For Each tempList As List(Of Button) In objAllSet
-            ' Each pick flips the turn, so this check ends the loop after the computer's single
-            ' move.
-            If Not isComputerTurn() Then Exit For
-            Dim nCountTotalSingleSet As Integer = tempList.Count
-            'Try to win first
-            Dim nCountForComputerLetter As Integer = GetcountForLetter(tempList, "y")
-            ' Two of this line's three squares hold Y. If the third square is taken,
-            ' PickAvailableButton finds no free square and the loop moves on.
-            If nCountTotalSingleSet - nCountForComputerLetter = 1 Then
-                PickAvailableButton(tempList)
-            Else
-                'See if we need to block
-                Dim nCountForComputerLetter2 As Integer = GetcountForLetter(tempList, "x")
-                ' Win and block are tested line by line in objAllSet order, so a block on an
-                ' earlier line is played before a win on a later line.
-                If nCountTotalSingleSet - nCountForComputerLetter2 = 1 Then
+        'Try to win first, then see if we need to block
+        For Each sLetter As String In {"y", "x"}
+            For Each tempList As List(Of Button) In objAllSet
+                ' Each pick flips the turn, so this check ends the loop after the computer's single
+                ' move.
+                If Not isComputerTurn() Then Exit For
+                Dim nCountTotalSingleSet As Integer = tempList.Count
+                Dim nCountForComputerLetter As Integer = GetcountForLetter(tempList, sLetter)
+                ' Two of this line's three squares hold the letter. If the third square is taken,
+                ' PickAvailableButton finds no free square and the loop moves on.
+                If nCountTotalSingleSet - nCountForComputerLetter = 1 Then
                     PickAvailableButton(tempList)
                 End If
-            End If
+            Next
         Next
 
         ' No win or block was made, so take the first free square in btn1 to btn9 order.
