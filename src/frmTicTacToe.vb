@@ -108,10 +108,10 @@ Public Class frmTicTacToe
                 ' move.
                 If Not isComputerTurn() Then Exit For
                 Dim nCountTotalSingleSet As Integer = tempList.Count
-                Dim nCountForComputerLetter As Integer = GetcountForLetter(tempList, sLetter)
+                Dim nCountForLetter As Integer = GetcountForLetter(tempList, sLetter)
                 ' Two of this line's three squares hold the letter. If the third square is taken,
                 ' PickAvailableButton finds no free square and the loop moves on.
-                If nCountTotalSingleSet - nCountForComputerLetter = 1 Then
+                If nCountTotalSingleSet - nCountForLetter = 1 Then
                     PickAvailableButton(tempList)
                 End If
             Next
